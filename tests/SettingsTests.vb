@@ -1,3 +1,4 @@
+Imports Microsoft.VisualBasic.ApplicationServices
 Imports Xunit
 
 Public Class SettingsTests
@@ -16,5 +17,17 @@ Public Class SettingsTests
 
         Assert.Equal(contacts, My.Settings.contacts)
         Assert.Equal(last, My.Settings.onehundredfive)
+    End Sub
+
+    <Fact>
+    Public Sub ShutdownSavesValues()
+        Dim value = Guid.NewGuid().ToString()
+        My.Settings.one = value
+
+        GetType(WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(My.Application, Nothing)
+
+        My.Settings.one = "changed"
+        My.Settings.Reload()
+        Assert.Equal(value, My.Settings.one)
     End Sub
 End Class
