@@ -1,6 +1,3 @@
-Imports Microsoft.VisualBasic.ApplicationServices
-Imports Xunit
-
 Public Class SettingsTests
 
     <Fact>
